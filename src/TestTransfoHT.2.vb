@@ -1,0 +1,191 @@
+Imports Microsoft.Office.Interop
+Partial Friend Class TestTransfoHT
+    Inherits System.Windows.Forms.Form
+#Region "Code généré par le Concepteur Windows Form "
+    Public WithEvents Label2 As System.Windows.Forms.Label
+#End Region
+
+#Region "Chargement du formulaire et import des combobox"
+    Private Sub TestTransfoHT_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        'Affichage du numero de version
+        Label2.Text = "V:" & FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileMajorPart & "." & FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileMinorPart
+
+        'Parametrage du formulaire
+        InitTestForm() 'Rempli la feuille de resultat
+
+        CreateExcelEntetesTransfoHT()
+
+
+        'Import des rapports déjà validé
+        CreerRefSerie()
+
+        'Importation des Fabricants
+        ImportFabricant()
+
+        'Mis à la date du jour
+        Me.Recu.Text = (Math.Round(New Decimal(Day(Now)), 2) & "/" & Math.Round(New Decimal(Month(Now)), 2)) & "/" & Math.Round(New Decimal(Year(Now)), 4)
+    End Sub
+
+    Public Function ImportNema()
+        'Ajout des NEMA 
+        Dim i As Object
+        Dim k As String
+
+        For i = 0 To 26
+            k = Str(i + 1) & Chr(i + 64)
+            Me.Nema.Items.Add(k)
+        Next
+
+        Me.Nema.Text = 1
+
+    End Function
+
+    Public Function ImportFabricant()
+        'Recupere les fabricants listés dans le fichiers bin
+        xlApp = New Excel.Application
+        xlBook = xlApp.Workbooks.Open(Microsoft.VisualBasic.Compatibility.VB6.Support.GetPath & "\Bin\Fabricants.bin", , False, , , , , , , True)
+        xlSheet = xlBook.Worksheets(1)
+
+        With xlSheet
+            'Affectation des intervalles ou doit se trouver le champs fabricant
+            .Name = "Fabricant"
+            Dim i As Object
+            Dim txt As String
+            'Defini la plage ou sont lues les informations  
+            For i = 1 To 500
+                'Lecture des données presente dans les cellules
+
+                'Colonne 1
+                txt = CStr(.Cells(i, 1))
+                If txt <> "" Then Me.Fabricant.Items.Add(txt)
+            Next i
+        End With
+        ' Quit closes Excel before the shared fields are cleared below.
+        xlApp.Quit()
+
+        'Ajout des NEMA 
+        Me.Nema.Text = 1
+        xlRang = Nothing
+        xlSheet = Nothing
+        xlBook = Nothing
+        xlApp = Nothing
+
+    End Function
+
+    Private Sub TestTransfoHT_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' End terminates the process at once, so nothing after it runs.
+        Dim Cancel As Short = eventArgs.Cancel
+        End
+
+        eventArgs.Cancel = Cancel
+    End Sub
+#End Region
+
+#Region "Lancement du processus de test sur le changement d'état de la primaire de la transfo"
+    Private Sub L2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles L2.SelectedIndexChanged
+        ' An L2 value that reads as zero, non-numeric text included, stops before the designation
+        ' is built.
+        If Val(Microsoft.VisualBasic.Compatibility.VB6.GetItemString(Me.L2, Me.L2.SelectedIndex)) = 0 Then Exit Sub
+        Designation.Text = GetDesignation()
+    End Sub
+
+    Public Function GetDesignation() As String
+        ' Only the exact text "0" is rejected. The function then returns Nothing, which leaves
+        ' Designation blank.
+        If Me.Capacitee.Text = "0" Then
+            MsgBox("Capacitée non sélectionée", MsgBoxStyle.Critical, Me.Text)
+            Exit Function
+        End If
+        ' Capacitee is left-padded to three digits, and only its last three are kept. Capacitee
+        ' 25, Primaire 14400, L1 120 and L2 240 give HV-POL-025-14.4--120-240-N.
+        GetDesignation = "HV-POL-" & Strings.Right("000" & Me.Capacitee.Text, 3) & "-" & Primaire.Text / 1000 & "--" & L1.Text & "-" & L2.Text & "-N"
+    End Function
+#End Region
+#Region "Calcul et affichage du DTR"
+    Public Function CalculDTRL1()
+        ' Primary voltage at the five taps is +5, +2.5, 0, -2.5 and -5 percent. 14400 gives 15120,
+        ' 14760, 14400, 14040 and 13680. The text must be numeric for the implicit conversion.
+        L1PC1.Text = Primaire.Text * 1.05
+        L1PC2.Text = Primaire.Text * 1.025
+        L1PC3.Text = Primaire.Text * 1
+        L1PC4.Text = Primaire.Text * 0.975
+        L1PC5.Text = Primaire.Text * 0.95
+
+        ' The nominal ratio is offered as the default. Val gives 0 for blank or non-numeric text.
+        L1R3.Text = InputBox("Valeur meusurée L1", "Ajustement DTR", CStr(Val(Primaire.Text) / Val(L1.Text)))
+        ' InputBox returns an empty string on Cancel or a cleared field, so the nominal ratio is
+        ' used as the reading.
+        If L1R3.Text = "" Then
+            L1R3.Text = CStr(Primaire.Text / L1.Text)
+        End If
+
+        ' Only the middle-tap ratio is measured, and the other four readings are scaled from it by
+        ' the same tap factors as the voltages.
+        L1R1.Text = Math.Round(L1R3.Text * 1.05, 3)
+        L1R2.Text = Math.Round(L1R3.Text * 1.025, 3)
+        ' The rounding happens after R1 and R2 are derived, so those use the raw entry, while R4
+        ' and R5 use the 3-decimal value.
+        L1R3.Text = Math.Round(CDbl(L1R3.Text), 3)
+        L1R4.Text = Math.Round(L1R3.Text * 0.975, 3)
+        L1R5.Text = Math.Round(L1R3.Text * 0.95, 3)
+
+        ' The deviation is the scaled reading minus the nominal ratio Primaire/L1, divided by the
+        ' tap factor. With Primaire 14400, L1 120 and a measured 121, R1 is 127.05 and D1 is
+        ' (127.05 - 120) / 1.05 = 6.714, while D3 is 1.
+        L1D1.Text = Math.Round((L1R1.Text - (Primaire.Text / L1.Text)) / 1.05, 3)
+        L1D2.Text = Math.Round((L1R2.Text - (Primaire.Text / L1.Text)) / 1.025, 3)
+        L1D3.Text = Math.Round((L1R3.Text - (Primaire.Text / L1.Text)) / 1, 3)
+        L1D4.Text = Math.Round((L1R4.Text - (Primaire.Text / L1.Text)) / 0.975, 3)
+        L1D5.Text = Math.Round((L1R5.Text - (Primaire.Text / L1.Text)) / 0.95, 3)
+
+        DTRL1.Text = "DTR L1=" & L1.Text
+    End Function
+
+    ''' <summary>
+    ''' Same computation as CalculDTRL1, against L2.
+    ''' </summary>
+    Public Function CalculDTRL2()
+        L2PC1.Text = Primaire.Text * 1.05
+        L2PC2.Text = Primaire.Text * 1.025
+        L2PC3.Text = Primaire.Text * 1
+        L2PC4.Text = Primaire.Text * 0.975
+        L2PC5.Text = Primaire.Text * 0.95
+
+        L2R3.Text = InputBox("Valeur meusurée L2", "Ajustement DTR", CStr(Val(Primaire.Text) / Val(L2.Text)))
+        If L2R3.Text = "" Then
+            L2R3.Text = CStr(Primaire.Text / L2.Text)
+        End If
+
+        L2R1.Text = Math.Round(L2R3.Text * 1.05, 3)
+        L2R2.Text = Math.Round(L2R3.Text * 1.025, 3)
+        L2R3.Text = Math.Round(CDbl(L2R3.Text), 3)
+        L2R4.Text = Math.Round(L2R3.Text * 0.975, 3)
+        L2R5.Text = Math.Round(L2R3.Text * 0.95, 3)
+
+        L2D1.Text = Math.Round((L2R1.Text - (Primaire.Text / L2.Text)) / 1.05, 3)
+        L2D2.Text = Math.Round((L2R2.Text - (Primaire.Text / L2.Text)) / 1.025, 3)
+        L2D3.Text = Math.Round((L2R3.Text - (Primaire.Text / L2.Text)) / 1, 3)
+        L2D4.Text = Math.Round((L2R4.Text - (Primaire.Text / L2.Text)) / 0.975, 3)
+        L2D5.Text = Math.Round((L2R5.Text - (Primaire.Text / L2.Text)) / 0.95, 3)
+    End Function
+#End Region
+
+#Region "Gestiondes objets de texte de la page de résultat"
+    Private Sub Numero_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Numero.SelectedIndexChanged
+        ' Col takes the numeric part of Numero, or 0 when there is none.
+        Col = Val(Numero.Text)
+    End Sub
+    Private Sub Primaire_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Primaire.TextChanged
+        Me.Primaire.Items.Add(Primaire.Text)
+    End Sub
+    Private Sub TesteLe_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TesteLe.TextChanged
+        ' Both TesteLe handlers copy into Recu, so typing or picking overwrites the date set at
+        ' load.
+        Recu.Text = TesteLe.Text
+    End Sub
+    Private Sub TesteLe_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TesteLe.SelectedIndexChanged
+        Recu.Text = TesteLe.Text
+    End Sub
+#End Region
+    
+End Class
