@@ -131,7 +131,7 @@ Module Module1
 		FileTimeToSystemTime(L, Horloge)
 		CloseHandle(hFichier)
         ' Str puts a leading space before non-negative numbers, which is why LTrim is needed.
-        InfoCreationFichier = "Fichier créé le " & LTrim(Str(Horloge.wDay)) & "/" & Str(Horloge.wMonth) & "/" & LTrim(Str(Horloge.wYear))
+        InfoCreationFichier = "Fichier créé le " & LTrim(Str(Horloge.wDay)) & "/" & LTrim(Str(Horloge.wMonth)) & "/" & LTrim(Str(Horloge.wYear))
 	End Function
 	
 	Public Function CreerRefSerie()

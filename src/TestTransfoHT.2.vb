@@ -18,12 +18,46 @@ Partial Friend Class TestTransfoHT
 
         'Import des rapports déjà validé
         CreerRefSerie()
+        'Affiche le fichier des series (nom, date et taille)
+        AboutSerial.DefInstance.Show()
 
         'Importation des Fabricants
         ImportFabricant()
 
         'Mis à la date du jour
         Me.Recu.Text = (Math.Round(New Decimal(Day(Now)), 2) & "/" & Math.Round(New Decimal(Month(Now)), 2)) & "/" & Math.Round(New Decimal(Year(Now)), 4)
+    End Sub
+
+    Public Sub InitTestForm()
+        Dim i As Short
+        ImportNema()
+
+        'Numeros du registre des series (500 numeros)
+        For i = 1 To 500
+            Me.Numero.Items.Add(i)
+        Next i
+        Me.Numero.SelectedIndex = 0
+
+        'Capacitees en KVA
+        Me.Capacitee.Items.AddRange(New Object() {10, 15, 25, 50, 75, 100, 167})
+
+        'Tensions secondaires
+        Me.L1.Items.AddRange(New Object() {120, 240})
+        Me.L2.Items.AddRange(New Object() {120, 240})
+
+        'Date du jour
+        Me.TesteLe.Items.Add((Math.Round(New Decimal(Day(Now)), 2) & "/" & Math.Round(New Decimal(Month(Now)), 2)) & "/" & Math.Round(New Decimal(Year(Now)), 4))
+
+        'Notes de 0 a 10 (10 : niveau d'huile optimal)
+        For i = 0 To 10
+            Me.Peinture.Items.Add(i)
+            Me.BPC.Items.Add(i)
+            Me.Huile.Items.Add(i)
+            Me.Contaminants.Items.Add(i)
+            Me.Niveau.Items.Add(i)
+            Me.ChemineeHT.Items.Add(i)
+            Me.ChemineeBT.Items.Add(i)
+        Next i
     End Sub
 
     Public Function ImportNema()

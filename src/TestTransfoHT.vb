@@ -58,4 +58,19 @@ Partial Friend Class TestTransfoHT
     ''' type-wide state, not per-form state.
     ''' </summary>
     Private Shared m_InitializingDefInstance As Boolean
+
+    Public Shared Property DefInstance() As TestTransfoHT
+        Get
+            ' Closing the form disposes it, so a disposed instance is replaced.
+            If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+                m_InitializingDefInstance = True
+                m_vb6FormDefInstance = New TestTransfoHT()
+                m_InitializingDefInstance = False
+            End If
+            DefInstance = m_vb6FormDefInstance
+        End Get
+        Set(ByVal Value As TestTransfoHT)
+            m_vb6FormDefInstance = Value
+        End Set
+    End Property
 End Class
