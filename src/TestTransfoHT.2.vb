@@ -106,6 +106,32 @@ Partial Friend Class TestTransfoHT
 
     End Function
 
+    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+        'Ajoute le Fabricant à la liste et au fichier des fabricants
+        If Trim(Me.Fabricant.Text) = "" Then Exit Sub
+        Me.Fabricant.Items.Add(Me.Fabricant.Text)
+
+        xlApp = New Excel.Application
+        xlBook = xlApp.Workbooks.Open(Microsoft.VisualBasic.Compatibility.VB6.Support.GetPath & "\Bin\Fabricants.bin", , False, , , , , , , True)
+        xlSheet = xlBook.Worksheets(1)
+        With xlSheet
+            Dim i As Short
+            'Premiere ligne vide des 500 lues par ImportFabricant
+            For i = 1 To 500
+                If CStr(.Cells(i, 1)) = "" Then
+                    .Cells(i, 1) = Me.Fabricant.Text
+                    Exit For
+                End If
+            Next i
+        End With
+        xlApp.SaveWorkspace(xlSheet.Name)
+        xlApp.Quit()
+        xlRang = Nothing
+        xlSheet = Nothing
+        xlBook = Nothing
+        xlApp = Nothing
+    End Sub
+
     Private Sub TestTransfoHT_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' End terminates the process at once, so nothing after it runs.
         Dim Cancel As Short = eventArgs.Cancel
@@ -123,6 +149,16 @@ Partial Friend Class TestTransfoHT
         Designation.Text = GetDesignation()
     End Sub
 
+    Private Sub Capacitee_Changed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Capacitee.SelectedIndexChanged, Capacitee.TextChanged
+        ' Comme pour L2, une capacitée nulle arrête avant tout calcul (InitializeComponent la met à "0").
+        If Val(Me.Capacitee.Text) = 0 Then Exit Sub
+        'Courant nominal de chaque enroulement : KVA * 1000 / tension
+        Label5.Text = Format(Val(Capacitee.Text) * 1000 / Val(Primaire.Text), "0.00") & "A"
+        Label3.Text = Format(Val(Capacitee.Text) * 1000 / Val(L1.Text), "0.00") & "A"
+        Label4.Text = Format(Val(Capacitee.Text) * 1000 / Val(L2.Text), "0.00") & "A"
+        Designation.Text = GetDesignation()
+    End Sub
+
     Public Function GetDesignation() As String
         ' Only the exact text "0" is rejected. The function then returns Nothing, which leaves
         ' Designation blank.
@@ -136,6 +172,11 @@ Partial Friend Class TestTransfoHT
     End Function
 #End Region
 #Region "Calcul et affichage du DTR"
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+        CalculDTRL1()
+        CalculDTRL2()
+    End Sub
+
     Public Function CalculDTRL1()
         ' Primary voltage at the five taps is +5, +2.5, 0, -2.5 and -5 percent. 14400 gives 15120,
         ' 14760, 14400, 14040 and 13680. The text must be numeric for the implicit conversion.
@@ -219,6 +260,81 @@ Partial Friend Class TestTransfoHT
     End Sub
     Private Sub TesteLe_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TesteLe.SelectedIndexChanged
         Recu.Text = TesteLe.Text
+    End Sub
+#End Region
+
+#Region "Sauvegarde du test"
+    Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
+        'Sauvegarder et quitter
+        EnregistrerTest()
+        Me.Close()
+    End Sub
+
+    Public Sub EnregistrerTest()
+        'Ecrit le test sur la ligne Col + 1 de TransfosHT.xls (la ligne 1 porte les entetes)
+        xlApp = New Excel.Application
+        xlBook = xlApp.Workbooks.Open(Microsoft.VisualBasic.Compatibility.VB6.Support.GetPath & "\Datas\Bases\TransfosHT.xls", , False, , , , , , , True)
+        xlSheet = xlBook.Worksheets(1)
+        With xlSheet
+            .Cells(Col + 1, 1) = Numero.Text
+            .Cells(Col + 1, 2) = Capacitee.Text
+            .Cells(Col + 1, 3) = Primaire.Text
+            .Cells(Col + 1, 4) = L1.Text
+            .Cells(Col + 1, 5) = L2.Text
+            .Cells(Col + 1, 6) = TesteLe.Text
+            .Cells(Col + 1, 7) = Fabricant.Text
+            .Cells(Col + 1, 8) = Modele.Text
+            .Cells(Col + 1, 9) = Serie.Text
+            .Cells(Col + 1, 10) = Recu.Text
+            .Cells(Col + 1, 11) = Designation.Text
+            .Cells(Col + 1, 12) = Localisation.Text
+            .Cells(Col + 1, 13) = L1R3.Text
+            .Cells(Col + 1, 14) = L2R3.Text
+            .Cells(Col + 1, 15) = L1R1.Text
+            .Cells(Col + 1, 16) = L1R2.Text
+            .Cells(Col + 1, 17) = L1R3.Text
+            .Cells(Col + 1, 18) = L1R4.Text
+            .Cells(Col + 1, 19) = L1R5.Text
+            .Cells(Col + 1, 20) = L1PC1.Text
+            .Cells(Col + 1, 21) = L1PC2.Text
+            .Cells(Col + 1, 22) = L1PC3.Text
+            .Cells(Col + 1, 23) = L1PC4.Text
+            .Cells(Col + 1, 24) = L1PC5.Text
+            .Cells(Col + 1, 25) = L1D1.Text
+            .Cells(Col + 1, 26) = L1D2.Text
+            .Cells(Col + 1, 27) = L1D3.Text
+            .Cells(Col + 1, 28) = L1D4.Text
+            .Cells(Col + 1, 29) = L1D5.Text
+            .Cells(Col + 1, 30) = L2D1.Text
+            .Cells(Col + 1, 31) = L2D2.Text
+            .Cells(Col + 1, 32) = L2D3.Text
+            .Cells(Col + 1, 33) = L2D4.Text
+            .Cells(Col + 1, 34) = L2D5.Text
+            .Cells(Col + 1, 35) = Peinture.Text
+            .Cells(Col + 1, 36) = IIf(JointHT.Checked, 1, 0)
+            .Cells(Col + 1, 37) = ChemineeHT.Text
+            .Cells(Col + 1, 38) = IIf(JointBT.Checked, 1, 0)
+            .Cells(Col + 1, 39) = ChemineeBT.Text
+            .Cells(Col + 1, 40) = IIf(PresenceEau.Checked, 1, 0)
+            .Cells(Col + 1, 41) = IIf(Arcs.Checked, 1, 0)
+            .Cells(Col + 1, 42) = Huile.Text
+            .Cells(Col + 1, 43) = "" 'Dommages physiques : aucun champ
+            .Cells(Col + 1, 44) = Combo1.Text
+            .Cells(Col + 1, 45) = Niveau.Text
+            .Cells(Col + 1, 46) = Contaminants.Text
+            .Cells(Col + 1, 47) = BPC.Text
+            .Cells(Col + 1, 48) = IIf(JointBT.Checked, 1, 0)
+            .Cells(Col + 1, 49) = ChemineeBT.Text
+        End With
+        xlApp.SaveWorkspace(xlSheet.Name)
+        xlApp.Quit()
+        xlRang = Nothing
+        xlSheet = Nothing
+        xlBook = Nothing
+        xlApp = Nothing
+
+        'Inscrit la serie au registre
+        EcrireINI(Microsoft.VisualBasic.Compatibility.VB6.Support.GetPath & "\serials.inf", "Serie", Str(Col), Serie.Text)
     End Sub
 #End Region
     
