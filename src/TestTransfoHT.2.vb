@@ -151,11 +151,12 @@ Partial Friend Class TestTransfoHT
 
     Private Sub Capacitee_Changed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Capacitee.SelectedIndexChanged, Capacitee.TextChanged
         ' Comme pour L2, une capacitée nulle arrête avant tout calcul (InitializeComponent la met à "0").
-        If Val(Me.Capacitee.Text) = 0 Then Exit Sub
+        Dim Puissance As Double = Val(Me.Capacitee.Text) * 1000
+        If Puissance = 0 Then Exit Sub
         'Courant nominal de chaque enroulement : KVA * 1000 / tension
-        Label5.Text = Format(Val(Capacitee.Text) * 1000 / Val(Primaire.Text), "0.00") & "A"
-        Label3.Text = Format(Val(Capacitee.Text) * 1000 / Val(L1.Text), "0.00") & "A"
-        Label4.Text = Format(Val(Capacitee.Text) * 1000 / Val(L2.Text), "0.00") & "A"
+        Label5.Text = Format(Puissance / Val(Primaire.Text), "0.00") & "A"
+        Label3.Text = Format(Puissance / Val(L1.Text), "0.00") & "A"
+        Label4.Text = Format(Puissance / Val(L2.Text), "0.00") & "A"
         Designation.Text = GetDesignation()
     End Sub
 
