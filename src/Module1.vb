@@ -10,6 +10,7 @@ Module Module1
 		Dim dwLowDateTime As Integer
 		Dim dwHighDateTime As Integer
 	End Structure
+	Public Const GENERIC_READ As Integer = &H80000000
 	Public Const GENERIC_WRITE As Integer = &H40000000
 	Public Const OPEN_EXISTING As Short = 3
 	Declare Function GetFileSize Lib "kernel32" (ByVal hFile As Integer, ByRef lpFileSizeHigh As Integer) As Integer
@@ -100,7 +101,7 @@ Module Module1
 		' With OPEN_EXISTING the handle is -1 when the file cannot be opened. GetFileSize then
 		' returns -1 as well, and that result is what decides existence. Share mode 3 is
 		' FILE_SHARE_READ plus FILE_SHARE_WRITE.
-		lngHandle = CreateFile(Fichier, GENERIC_WRITE, 3, 0, OPEN_EXISTING, 0, 0)
+		lngHandle = CreateFile(Fichier, GENERIC_READ, 3, 0, OPEN_EXISTING, 0, 0)
 		
 		
 		' The label is filled before the existence test, so it is also set for a missing file.
@@ -121,7 +122,7 @@ Module Module1
 		Dim P As FILETIME
 		Dim Horloge As SYSTEMTIME
 		Dim hFichier As Integer
-		hFichier = CreateFile(Fichier, GENERIC_WRITE, 3, 0, OPEN_EXISTING, 0, 0)
+		hFichier = CreateFile(Fichier, GENERIC_READ, 3, 0, OPEN_EXISTING, 0, 0)
 		
 		' Creation and last-access times both land in L and are discarded. Only the last-write
 		' time in P is kept, and L is then reused for the local time.
@@ -163,7 +164,7 @@ Module Module1
                 .Cells(x + 1, 3) = ""
             Next x
         End With
-        xlApp.SaveWorkspace(xlSheet.Name)
+        xlBook.Save()
         ' Excel is quit before the references are released, so no hidden Excel instance stays
         ' open.
         xlApp.Quit()
@@ -186,7 +187,7 @@ Module Module1
                 .Cells(x, 2) = "KVA"
             Next x
         End With
-		xlApp.SaveWorkspace(xlSheet.Name)
+		xlBook.Save()
 		xlApp.Quit()
 		xlRang = Nothing
 		xlSheet = Nothing
@@ -194,21 +195,21 @@ Module Module1
         xlApp = Nothing
     End Function
 	''' <summary>
-	''' MoveFile fails when the target exists, so a .bak left by an earlier run stops that file from
-	''' being backed up. Return values are ignored, and a successful move leaves no .bin behind.
+	''' Each .bin is copied to its .bak, over the .bak of an earlier run, and stays in place.
+	''' Return values are ignored.
 	''' </summary>
 	Public Function SauvegarderBases()
 		Dim fichier1 As String
 		Dim Fichier2 As String
 		fichier1 = VB6.GetPath & "\Bin\nema.bin"
 		Fichier2 = VB6.GetPath & "\Bin\nema.bak"
-		MoveFile(fichier1, Fichier2)
+		CopyFile(fichier1, Fichier2, False)
 		Fichier2 = VB6.GetPath & "\Bin\capacitées.bin"
 		fichier1 = VB6.GetPath & "\Bin\capacitées.bak"
-		MoveFile(Fichier2, fichier1)
+		CopyFile(Fichier2, fichier1, False)
 		fichier1 = VB6.GetPath & "\Bin\Fabricants.bin"
 		Fichier2 = VB6.GetPath & "\Bin\Fabricants.bak"
-		MoveFile(fichier1, Fichier2)
+		CopyFile(fichier1, Fichier2, False)
 	End Function
     Public Function CreateExcelEntetesTransfoHT()
         Dim lentree As Short
@@ -278,7 +279,7 @@ Module Module1
                 .Cells(1, 48) = "Joint Secondaire"
                 .Cells(1, 49) = "Cheminée secondaire"
             End With
-            xlApp.SaveWorkspace(xlSheet.Name)
+            xlBook.Save()
             xlApp.Quit()
             xlRang = Nothing
             xlSheet = Nothing

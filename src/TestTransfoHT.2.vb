@@ -65,8 +65,8 @@ Partial Friend Class TestTransfoHT
         Dim i As Object
         Dim k As String
 
-        For i = 0 To 26
-            k = Str(i + 1) & Chr(i + 64)
+        For i = 0 To 25
+            k = Str(i + 1) & Chr(i + 65)
             Me.Nema.Items.Add(k)
         Next
 
@@ -124,7 +124,7 @@ Partial Friend Class TestTransfoHT
                 End If
             Next i
         End With
-        xlApp.SaveWorkspace(xlSheet.Name)
+        xlBook.Save()
         xlApp.Quit()
         xlRang = Nothing
         xlSheet = Nothing
@@ -205,14 +205,14 @@ Partial Friend Class TestTransfoHT
         L1R4.Text = Math.Round(L1R3.Text * 0.975, 3)
         L1R5.Text = Math.Round(L1R3.Text * 0.95, 3)
 
-        ' The deviation is the scaled reading minus the nominal ratio Primaire/L1, divided by the
-        ' tap factor. With Primaire 14400, L1 120 and a measured 121, R1 is 127.05 and D1 is
-        ' (127.05 - 120) / 1.05 = 6.714, while D3 is 1.
-        L1D1.Text = Math.Round((L1R1.Text - (Primaire.Text / L1.Text)) / 1.05, 3)
-        L1D2.Text = Math.Round((L1R2.Text - (Primaire.Text / L1.Text)) / 1.025, 3)
-        L1D3.Text = Math.Round((L1R3.Text - (Primaire.Text / L1.Text)) / 1, 3)
-        L1D4.Text = Math.Round((L1R4.Text - (Primaire.Text / L1.Text)) / 0.975, 3)
-        L1D5.Text = Math.Round((L1R5.Text - (Primaire.Text / L1.Text)) / 0.95, 3)
+        ' The deviation is the scaled reading minus the nominal ratio at that tap, tap voltage/L1,
+        ' divided by the tap factor. With Primaire 14400, L1 120 and a measured 121, R1 is 127.05
+        ' and D1 is (127.05 - 126) / 1.05 = 1, as is D3.
+        L1D1.Text = Math.Round((L1R1.Text - (L1PC1.Text / L1.Text)) / 1.05, 3)
+        L1D2.Text = Math.Round((L1R2.Text - (L1PC2.Text / L1.Text)) / 1.025, 3)
+        L1D3.Text = Math.Round((L1R3.Text - (L1PC3.Text / L1.Text)) / 1, 3)
+        L1D4.Text = Math.Round((L1R4.Text - (L1PC4.Text / L1.Text)) / 0.975, 3)
+        L1D5.Text = Math.Round((L1R5.Text - (L1PC5.Text / L1.Text)) / 0.95, 3)
 
         DTRL1.Text = "DTR L1=" & L1.Text
     End Function
@@ -238,11 +238,11 @@ Partial Friend Class TestTransfoHT
         L2R4.Text = Math.Round(L2R3.Text * 0.975, 3)
         L2R5.Text = Math.Round(L2R3.Text * 0.95, 3)
 
-        L2D1.Text = Math.Round((L2R1.Text - (Primaire.Text / L2.Text)) / 1.05, 3)
-        L2D2.Text = Math.Round((L2R2.Text - (Primaire.Text / L2.Text)) / 1.025, 3)
-        L2D3.Text = Math.Round((L2R3.Text - (Primaire.Text / L2.Text)) / 1, 3)
-        L2D4.Text = Math.Round((L2R4.Text - (Primaire.Text / L2.Text)) / 0.975, 3)
-        L2D5.Text = Math.Round((L2R5.Text - (Primaire.Text / L2.Text)) / 0.95, 3)
+        L2D1.Text = Math.Round((L2R1.Text - (L2PC1.Text / L2.Text)) / 1.05, 3)
+        L2D2.Text = Math.Round((L2R2.Text - (L2PC2.Text / L2.Text)) / 1.025, 3)
+        L2D3.Text = Math.Round((L2R3.Text - (L2PC3.Text / L2.Text)) / 1, 3)
+        L2D4.Text = Math.Round((L2R4.Text - (L2PC4.Text / L2.Text)) / 0.975, 3)
+        L2D5.Text = Math.Round((L2R5.Text - (L2PC5.Text / L2.Text)) / 0.95, 3)
     End Function
 #End Region
 
@@ -251,8 +251,8 @@ Partial Friend Class TestTransfoHT
         ' Col takes the numeric part of Numero, or 0 when there is none.
         Col = Val(Numero.Text)
     End Sub
-    Private Sub Primaire_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Primaire.TextChanged
-        Me.Primaire.Items.Add(Primaire.Text)
+    Private Sub Primaire_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Primaire.Leave
+        If Not Me.Primaire.Items.Contains(Primaire.Text) Then Me.Primaire.Items.Add(Primaire.Text)
     End Sub
     Private Sub TesteLe_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TesteLe.TextChanged
         ' Both TesteLe handlers copy into Recu, so typing or picking overwrites the date set at
@@ -327,7 +327,7 @@ Partial Friend Class TestTransfoHT
             .Cells(Col + 1, 48) = IIf(JointBT.Checked, 1, 0)
             .Cells(Col + 1, 49) = ChemineeBT.Text
         End With
-        xlApp.SaveWorkspace(xlSheet.Name)
+        xlBook.Save()
         xlApp.Quit()
         xlRang = Nothing
         xlSheet = Nothing

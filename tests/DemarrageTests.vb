@@ -6,7 +6,7 @@ Public Class DemarrageTests
     Sub LeChargementRemplitLeFormulaireEtCreeLeClasseur()
         Dim f = Formulaire()
         Assert.Equal("V:1.0", f.Label2.Text)
-        Assert.Equal(27, f.Nema.Items.Count)
+        Assert.Equal(26, f.Nema.Items.Count)
         Assert.Equal(Now.Day & "/" & Now.Month & "/" & Now.Year, f.Recu.Text)
         Assert.Equal(500, f.Numero.Items.Count)
         Assert.Equal(1S, Col)

@@ -30,8 +30,8 @@ Public Class ExcelTests
         Dim f = Formulaire()
         UpdateTableNemA()
         Assert.Equal(f.Nema.Items(0).ToString(), Cellule("Bin/nema.bin", 0, 0))
-        Assert.Equal(f.Nema.Items(26).ToString(), Cellule("Bin/nema.bin", 26, 0))
-        Assert.Null(Cellule("Bin/nema.bin", 27, 0))
+        Assert.Equal(f.Nema.Items(25).ToString(), Cellule("Bin/nema.bin", 25, 0))
+        Assert.Null(Cellule("Bin/nema.bin", 26, 0))
     End Sub
 
     <Fact>

@@ -10,15 +10,34 @@ Public Class FormulaireTests
         Repondre(AddressOf f.Command2.PerformClick, "121", "61")
         Assert.Equal("15120", f.L1PC1.Text)
         Assert.Equal("127.05", f.L1R1.Text)
-        Assert.Equal("6.714", f.L1D1.Text)
+        Assert.Equal("1", f.L1D1.Text)
         Assert.Equal("1", f.L1D3.Text)
         Assert.Equal("64.05", f.L2R1.Text)
-        Assert.Equal("3.857", f.L2D1.Text)
+        Assert.Equal("1", f.L2D1.Text)
 
         Repondre(AddressOf f.Command2.PerformClick, "", "")
         Assert.Equal("120", f.L1R3.Text)
         Assert.Equal("0", f.L1D3.Text)
         Assert.Equal("60", f.L2R3.Text)
+        'Transfo parfait : aucun ecart aux prises hors centre
+        Assert.Equal({"0", "0", "0", "0"}, {f.L1D1.Text, f.L1D5.Text, f.L2D1.Text, f.L2D5.Text})
+    End Sub
+
+    <Fact>
+    Sub PrimaireGardeChaqueTensionSaisieUneFois()
+        Dim f = Formulaire()
+        f.Primaire.Items.Clear()
+        f.ActiveControl = f.Primaire
+        For Each Saisie In {"1", "13", "132", "1320", "13200"}
+            f.Primaire.Text = Saisie
+        Next
+        f.ActiveControl = f.L1
+        f.ActiveControl = f.Primaire
+        f.Primaire.SelectedIndex = 0
+        f.ActiveControl = f.L1
+        Dim Liste = f.Primaire.Items.Cast(Of String)().ToArray()
+        f.Primaire.Text = "14400"
+        Assert.Equal({"13200"}, Liste)
     End Sub
 
     <Fact>

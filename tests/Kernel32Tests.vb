@@ -47,21 +47,17 @@ Public Class Kernel32Tests
     End Sub
 
     <Fact>
-    Sub SauvegarderBasesDeplaceLesBinSaufCeuxDejaSauves()
+    Sub SauvegarderBasesCopieLesBinSurLesAnciensBak()
         Dim Bin = Dossier("Bin")
         IO.File.WriteAllText(IO.Path.Combine(Bin, "nema.bak"), "ancienne")
         Try
             SauvegarderBases()
-            Assert.True(IO.File.Exists(IO.Path.Combine(Bin, "nema.bin")))
-            Assert.Equal("ancienne", IO.File.ReadAllText(IO.Path.Combine(Bin, "nema.bak")))
-            For Each Nom In {"capacitées", "Fabricants"}
-                Assert.False(IO.File.Exists(IO.Path.Combine(Bin, Nom & ".bin")))
-                Assert.True(IO.File.Exists(IO.Path.Combine(Bin, Nom & ".bak")))
+            For Each Nom In {"nema", "capacitées", "Fabricants"}
+                Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Bin, Nom & ".bin")), IO.File.ReadAllBytes(IO.Path.Combine(Bin, Nom & ".bak")))
             Next
         Finally
-            IO.File.Delete(IO.Path.Combine(Bin, "nema.bak"))
-            For Each Nom In {"capacitées", "Fabricants"}
-                If IO.File.Exists(IO.Path.Combine(Bin, Nom & ".bak")) Then IO.File.Move(IO.Path.Combine(Bin, Nom & ".bak"), IO.Path.Combine(Bin, Nom & ".bin"))
+            For Each Nom In {"nema", "capacitées", "Fabricants"}
+                IO.File.Delete(IO.Path.Combine(Bin, Nom & ".bak"))
             Next
         End Try
     End Sub

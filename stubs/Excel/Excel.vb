@@ -15,15 +15,6 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ' Ecrit chaque classeur ouvert dans son propre fichier
-        Public Sub SaveWorkspace(Optional ByVal Filename As Object = Nothing)
-            For Each Classeur As Workbook In m_Workbooks.Ouverts
-                Using Flux As New FileStream(Classeur.Chemin, FileMode.Create, FileAccess.Write)
-                    Classeur.Classeur.Write(Flux)
-                End Using
-            Next
-        End Sub
-
         ' Ferme les classeurs sans les ecrire
         Public Sub Quit()
             For Each Classeur As Workbook In m_Workbooks.Ouverts
@@ -55,6 +46,13 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(ByVal Classeur As IWorkbook, ByVal Chemin As String)
             Me.Classeur = Classeur
             Me.Chemin = Chemin
+        End Sub
+
+        ' Ecrit le classeur dans son propre fichier
+        Public Sub Save()
+            Using Flux As New FileStream(Chemin, FileMode.Create, FileAccess.Write)
+                Classeur.Write(Flux)
+            End Using
         End Sub
 
         ' Index a partir de 1
