@@ -247,7 +247,7 @@ Partial Friend Class TestTransfoHT
 #End Region
 
 #Region "Gestiondes objets de texte de la page de résultat"
-    Private Sub Numero_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Numero.SelectedIndexChanged
+    Private Sub Numero_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Numero.SelectedIndexChanged, Numero.TextChanged
         ' Col takes the numeric part of Numero, or 0 when there is none.
         Col = Val(Numero.Text)
     End Sub

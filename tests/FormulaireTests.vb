@@ -100,6 +100,12 @@ Public Class FormulaireTests
             Assert.Equal("0", Cellule(Classeur, 5, 39))
             Assert.Equal(f.ChemineeBT.Text, Cellule(Classeur, 5, 48))
             Assert.Equal(f.Serie.Text, LireINI(VB6.GetPath & "\serials.inf", "Serie", Str(5), ""))
+
+            'Numero tape au clavier, sans choix dans la liste
+            f.Numero.Text = "07"
+            f.EnregistrerTest()
+            Assert.Equal("07", Cellule(Classeur, 7, 0))
+            Assert.Equal("5", Cellule(Classeur, 5, 0))
         Finally
             f.Numero.SelectedIndex = 0
         End Try
