@@ -55,14 +55,6 @@ int CopyFileA(const char *from, const char *to, int failIfExists) {
     return ok;
 }
 
-int MoveFileA(const char *from, const char *to) {
-    char *src = path(from), *dst = path(to);
-    int ok = exists(src) && !exists(dst) && rename(src, dst) == 0;
-    free(src);
-    free(dst);
-    return ok;
-}
-
 int CreateFileA(const char *name, uint32_t access, int share, int *security, int disposition, int flags, int templ) {
     if (disposition != OPEN_EXISTING) return -1;
     int mode = (access & GENERIC_READ) && (access & GENERIC_WRITE) ? O_RDWR : (access & GENERIC_WRITE) ? O_WRONLY : O_RDONLY;
