@@ -44,8 +44,8 @@ Module Module1
 	End Structure
 	Declare Function FileTimeToSystemTime Lib "kernel32" (ByRef lpFileTime As FILETIME, ByRef lpSystemTime As SYSTEMTIME) As Integer
 	Declare Function FileTimeToLocalFileTime Lib "kernel32" (ByRef lpFileTime As FILETIME, ByRef lpLocalFileTime As FILETIME) As Integer
-	Declare Function GetPublicProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-	Declare Function WritePublicProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+	Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+	Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 	Dim lngHandle As Integer
 	
 	Public xlApp As Microsoft.Office.Interop.Excel.Application
@@ -62,7 +62,7 @@ Module Module1
 		TheString.Value = Space(256)
 		' The call returns the number of characters copied without the terminating null. Left
 		' keeps only those and drops the space padding. A missing key yields sDefault.
-		iLen = GetPublicProfileString(sSection, sKey, sDefault, TheString.Value, 255, sINIFile)
+		iLen = GetPrivateProfileString(sSection, sKey, sDefault, TheString.Value, 255, sINIFile)
 		Ret = Left(TheString.Value, iLen)
 		LireINI = Ret
 	End Function
@@ -93,7 +93,7 @@ Module Module1
 				Mid(Temp, Index) = " "
 			End If
 		Next Index
-		lret = WritePublicProfileString(sSection, sKey, Temp, sINIFile)
+		lret = WritePrivateProfileString(sSection, sKey, Temp, sINIFile)
 	End Sub
 	Public Function FichierExiste(ByRef Fichier As String) As Boolean
 		
