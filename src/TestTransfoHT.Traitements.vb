@@ -181,11 +181,11 @@ Partial Friend Class TestTransfoHT
     Public Function CalculDTRL1()
         ' Primary voltage at the five taps is +5, +2.5, 0, -2.5 and -5 percent. 14400 gives 15120,
         ' 14760, 14400, 14040 and 13680. The text must be numeric for the implicit conversion.
-        L1PC1.Text = Primaire.Text * 1.05
-        L1PC2.Text = Primaire.Text * 1.025
-        L1PC3.Text = Primaire.Text * 1
-        L1PC4.Text = Primaire.Text * 0.975
-        L1PC5.Text = Primaire.Text * 0.95
+        L1PC1.Text = Primaire.Text * RatioA1
+        L1PC2.Text = Primaire.Text * RatioA2
+        L1PC3.Text = Primaire.Text * RatioA3
+        L1PC4.Text = Primaire.Text * RatioA4
+        L1PC5.Text = Primaire.Text * RatioA5
 
         ' The nominal ratio is offered as the default. Val gives 0 for blank or non-numeric text.
         L1R3.Text = InputBox("Valeur meusurée L1", "Ajustement DTR", CStr(Val(Primaire.Text) / Val(L1.Text)))
@@ -197,22 +197,22 @@ Partial Friend Class TestTransfoHT
 
         ' Only the middle-tap ratio is measured, and the other four readings are scaled from it by
         ' the same tap factors as the voltages.
-        L1R1.Text = Math.Round(L1R3.Text * 1.05, 3)
-        L1R2.Text = Math.Round(L1R3.Text * 1.025, 3)
+        L1R1.Text = Math.Round(L1R3.Text * RatioA1, 3)
+        L1R2.Text = Math.Round(L1R3.Text * RatioA2, 3)
         ' The rounding happens after R1 and R2 are derived, so those use the raw entry, while R4
         ' and R5 use the 3-decimal value.
         L1R3.Text = Math.Round(CDbl(L1R3.Text), 3)
-        L1R4.Text = Math.Round(L1R3.Text * 0.975, 3)
-        L1R5.Text = Math.Round(L1R3.Text * 0.95, 3)
+        L1R4.Text = Math.Round(L1R3.Text * RatioA4, 3)
+        L1R5.Text = Math.Round(L1R3.Text * RatioA5, 3)
 
         ' The deviation is the scaled reading minus the nominal ratio at that tap, tap voltage/L1,
         ' divided by the tap factor. With Primaire 14400, L1 120 and a measured 121, R1 is 127.05
         ' and D1 is (127.05 - 126) / 1.05 = 1, as is D3.
-        L1D1.Text = Math.Round((L1R1.Text - (L1PC1.Text / L1.Text)) / 1.05, 3)
-        L1D2.Text = Math.Round((L1R2.Text - (L1PC2.Text / L1.Text)) / 1.025, 3)
-        L1D3.Text = Math.Round((L1R3.Text - (L1PC3.Text / L1.Text)) / 1, 3)
-        L1D4.Text = Math.Round((L1R4.Text - (L1PC4.Text / L1.Text)) / 0.975, 3)
-        L1D5.Text = Math.Round((L1R5.Text - (L1PC5.Text / L1.Text)) / 0.95, 3)
+        L1D1.Text = Math.Round((L1R1.Text - (L1PC1.Text / L1.Text)) / RatioA1, 3)
+        L1D2.Text = Math.Round((L1R2.Text - (L1PC2.Text / L1.Text)) / RatioA2, 3)
+        L1D3.Text = Math.Round((L1R3.Text - (L1PC3.Text / L1.Text)) / RatioA3, 3)
+        L1D4.Text = Math.Round((L1R4.Text - (L1PC4.Text / L1.Text)) / RatioA4, 3)
+        L1D5.Text = Math.Round((L1R5.Text - (L1PC5.Text / L1.Text)) / RatioA5, 3)
 
         DTRL1.Text = "DTR L1=" & L1.Text
     End Function
@@ -221,28 +221,28 @@ Partial Friend Class TestTransfoHT
     ''' Same computation as CalculDTRL1, against L2.
     ''' </summary>
     Public Function CalculDTRL2()
-        L2PC1.Text = Primaire.Text * 1.05
-        L2PC2.Text = Primaire.Text * 1.025
-        L2PC3.Text = Primaire.Text * 1
-        L2PC4.Text = Primaire.Text * 0.975
-        L2PC5.Text = Primaire.Text * 0.95
+        L2PC1.Text = Primaire.Text * RatioA1
+        L2PC2.Text = Primaire.Text * RatioA2
+        L2PC3.Text = Primaire.Text * RatioA3
+        L2PC4.Text = Primaire.Text * RatioA4
+        L2PC5.Text = Primaire.Text * RatioA5
 
         L2R3.Text = InputBox("Valeur meusurée L2", "Ajustement DTR", CStr(Val(Primaire.Text) / Val(L2.Text)))
         If L2R3.Text = "" Then
             L2R3.Text = CStr(Primaire.Text / L2.Text)
         End If
 
-        L2R1.Text = Math.Round(L2R3.Text * 1.05, 3)
-        L2R2.Text = Math.Round(L2R3.Text * 1.025, 3)
+        L2R1.Text = Math.Round(L2R3.Text * RatioA1, 3)
+        L2R2.Text = Math.Round(L2R3.Text * RatioA2, 3)
         L2R3.Text = Math.Round(CDbl(L2R3.Text), 3)
-        L2R4.Text = Math.Round(L2R3.Text * 0.975, 3)
-        L2R5.Text = Math.Round(L2R3.Text * 0.95, 3)
+        L2R4.Text = Math.Round(L2R3.Text * RatioA4, 3)
+        L2R5.Text = Math.Round(L2R3.Text * RatioA5, 3)
 
-        L2D1.Text = Math.Round((L2R1.Text - (L2PC1.Text / L2.Text)) / 1.05, 3)
-        L2D2.Text = Math.Round((L2R2.Text - (L2PC2.Text / L2.Text)) / 1.025, 3)
-        L2D3.Text = Math.Round((L2R3.Text - (L2PC3.Text / L2.Text)) / 1, 3)
-        L2D4.Text = Math.Round((L2R4.Text - (L2PC4.Text / L2.Text)) / 0.975, 3)
-        L2D5.Text = Math.Round((L2R5.Text - (L2PC5.Text / L2.Text)) / 0.95, 3)
+        L2D1.Text = Math.Round((L2R1.Text - (L2PC1.Text / L2.Text)) / RatioA1, 3)
+        L2D2.Text = Math.Round((L2R2.Text - (L2PC2.Text / L2.Text)) / RatioA2, 3)
+        L2D3.Text = Math.Round((L2R3.Text - (L2PC3.Text / L2.Text)) / RatioA3, 3)
+        L2D4.Text = Math.Round((L2R4.Text - (L2PC4.Text / L2.Text)) / RatioA4, 3)
+        L2D5.Text = Math.Round((L2R5.Text - (L2PC5.Text / L2.Text)) / RatioA5, 3)
     End Function
 #End Region
 
