@@ -25,7 +25,7 @@ Partial Friend Class TestTransfoHT
         ImportFabricant()
 
         'Mis à la date du jour
-        Me.Recu.Text = (Math.Round(New Decimal(Day(Now)), 2) & "/" & Math.Round(New Decimal(Month(Now)), 2)) & "/" & Math.Round(New Decimal(Year(Now)), 4)
+        Me.Recu.Text = Day(Now) & "/" & Month(Now) & "/" & Year(Now)
     End Sub
 
     Public Sub InitTestForm()
@@ -46,7 +46,7 @@ Partial Friend Class TestTransfoHT
         Me.L2.Items.AddRange(New Object() {120, 240})
 
         'Date du jour
-        Me.TesteLe.Items.Add((Math.Round(New Decimal(Day(Now)), 2) & "/" & Math.Round(New Decimal(Month(Now)), 2)) & "/" & Math.Round(New Decimal(Year(Now)), 4))
+        Me.TesteLe.Items.Add(Day(Now) & "/" & Month(Now) & "/" & Year(Now))
 
         'Notes de 0 a 10 (10 : niveau d'huile optimal)
         For i = 0 To 10
