@@ -55,7 +55,6 @@ Module Module1
     Public Col As Short
 	
 	Public Function LireINI(ByRef sINIFile As String, ByRef sSection As String, ByRef sKey As String, ByRef sDefault As String) As String
-		Dim Ret As Object
 		Dim iLen As Short
 		Dim TheString As VB6.FixedLengthString
 		TheString = New VB6.FixedLengthString(256)
@@ -63,8 +62,7 @@ Module Module1
 		' The call returns the number of characters copied without the terminating null. Left
 		' keeps only those and drops the space padding. A missing key yields sDefault.
 		iLen = GetPrivateProfileString(sSection, sKey, sDefault, TheString.Value, 255, sINIFile)
-		Ret = Left(TheString.Value, iLen)
-		LireINI = Ret
+		LireINI = Left(TheString.Value, iLen)
 	End Function
 	Public Function ExtaireImageResource(ByRef Res As Short, ByRef DataType As Short) As Microsoft.Office.Interop.Excel.Point
 		Dim Rec As Object
